@@ -17,8 +17,8 @@ Public Class Showlog
         End If
         Dim intStopPosition As Object
         intStopPosition = InStr(StartPosition, StrToProcess, strStop)
-        ' A stop marker not found, or found at position 1, takes the rest of the string.
-        If intStopPosition < 2 Then intStopPosition = Len(StrToProcess) + 1
+        ' A stop marker not found takes the rest of the string.
+        If intStopPosition < 1 Then intStopPosition = Len(StrToProcess) + 1
         Return Mid(StrToProcess, StartPosition, intStopPosition - StartPosition)
 
     End Function
