@@ -8,14 +8,14 @@ Public Class Showlog
     ''' gives "b".
     ''' </summary>
     Function between(ByVal StrToProcess, ByVal strStart, ByVal strStop)
-        Dim StartPosition As Object
+        Dim StartPosition As Integer
         StartPosition = InStr(StrToProcess, strStart)
         ' A missing start marker makes extraction begin at the first character.
         If StartPosition > 0 Then
             StartPosition = StartPosition + Len(strStart)
         Else : StartPosition = 1
         End If
-        Dim intStopPosition As Object
+        Dim intStopPosition As Integer
         intStopPosition = InStr(StartPosition, StrToProcess, strStop)
         ' A stop marker not found takes the rest of the string.
         If intStopPosition < 1 Then intStopPosition = Len(StrToProcess) + 1
