@@ -8,15 +8,10 @@ Public Class form3
         log = Replace(log, vbCrLf, vbLf)
         Dim warnings As String = ""
         Dim errors As String = ""
-        Dim pos As Integer = 1
-        Do While pos <= Len(log)
-            Dim lineEnd As Integer = InStr(pos, log, vbLf)
-            If lineEnd = 0 Then lineEnd = Len(log) + 1
-            Dim line As String = Mid(log, pos, lineEnd - pos)
+        For Each line As String In Split(log, vbLf)
             If InStr(line, "WARNING") > 0 Then warnings &= line & vbCrLf
             If InStr(line, "ERROR") > 0 Then errors &= line & vbCrLf
-            pos = lineEnd + 1
-        Loop
+        Next
         Warningtxt.Text = warnings
         Errortxt.Text = errors
     End Sub
